@@ -53,6 +53,9 @@ Public Class Collatz
     Private Sub cmdReset_Click(sender As Object, e As EventArgs) Handles cmdReset.Click
         txtInput.Clear()
         txtResult.Clear()
+        ToolStripStatusLabelInput.Text = "Input: "
+        ToolStripStatusLabelMax.Text = "Max: "
+        ToolStripStatusLabelNumber.Text = "Number: "
         txtInput.Focus()
     End Sub
 End Class

@@ -66,12 +66,13 @@ Public Class CollatzTests
     End Sub
 
     <Fact>
-    Public Sub ResetClearsInputAndResult()
+    Public Sub ResetClearsInputResultAndStatus()
         OpenForm("6")
         form.cmdCalc.PerformClick()
         form.cmdReset.PerformClick()
         Assert.Equal("", form.txtInput.Text)
         Assert.Equal("", form.txtResult.Text)
+        Assert.Equal("Input: |Max: |Number: ", form.ToolStripStatusLabelInput.Text & "|" & form.ToolStripStatusLabelMax.Text & "|" & form.ToolStripStatusLabelNumber.Text)
     End Sub
 
     <Theory>
